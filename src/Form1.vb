@@ -1,0 +1,7 @@
+''' <summary>
+''' Controls and layout are set only in the designer part of this class.
+''' </summary>
+Public Class Form1
+
+
+End Class
