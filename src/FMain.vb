@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Controls and layout are set only in the designer part of this class.
 ''' </summary>
-Public Class Form1
+Public Class FMain
 
 
 End Class

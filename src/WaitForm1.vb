@@ -1,0 +1,7 @@
+''' <summary>
+''' The program's wait form, shown by the main window's SplashScreenManager.
+''' </summary>
+Public Class WaitForm1
+    Inherits DevExpress.XtraWaitForm.WaitForm
+
+End Class
