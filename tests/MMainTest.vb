@@ -3,7 +3,7 @@ Public Class MMainTest
     Sub MainApreLaFinestraECreaCartelleELog()
         Dim cartella As String = IO.Path.GetDirectoryName(GetType(ZALVITIA.MMain).Assembly.Location)
         Dim database As String = IO.Path.Combine(cartella, "Data", "data.mdb")
-        IO.File.Delete(database)
+        If IO.File.Exists(database) Then IO.File.Delete(database)
         Dim titolo As String = Nothing
         AddHandler Application.Idle,
             Sub()
