@@ -56,7 +56,8 @@ Module MMain
         NT.CN.Open()
 
         If Not NT.ControllaDataBase(Errore) Then
-
+            MsgBox(Errore.MessaggioErrore, vbCritical, "ZALVITIA")
+            Exit Sub
         End If
 
         NT.NomeProgramma = "ZALVITIA"
