@@ -16,17 +16,14 @@ Module MMain
         DevExpress.Skins.SkinManager.EnableFormSkins()
         DevExpress.Skins.SkinManager.EnableMdiFormSkins()
 
-        Dim infoFile As System.IO.FileInfo
-        infoFile = New System.IO.FileInfo(Reflection.Assembly.GetExecutingAssembly.Location)
+        Dim infoFile As New System.IO.FileInfo(Reflection.Assembly.GetExecutingAssembly.Location)
         ' The program folder keeps a trailing backslash, e.g. "C:\App\".
         NT.PercorsoProgramma = infoFile.DirectoryName & "\"
         NT.PercorsoTemp = infoFile.DirectoryName & "\temp"
         NT.PercorsoTempUpdate = infoFile.DirectoryName & "\tempupdate"
         NT.PercorsoCataloghi = infoFile.DirectoryName & "\cataloghi"
-        Dim parti() As String
-        parti = Split(NT.PercorsoProgramma, "\")
         ' First path segment, e.g. "C:" from "C:\App\".
-        NT.VolumeProgramma = parti(0)
+        NT.VolumeProgramma = Split(NT.PercorsoProgramma, "\")(0)
 
         NT.ColoreFasciaSplash = Color.FromArgb(237, 28, 36) 'colore rosso
 
