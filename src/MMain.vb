@@ -71,9 +71,7 @@ Module MMain
         NT.Inizializza()
 
         Try
-            If Not NT.SalvaLog("Apro il programma", 1, 3, Errore) Then
-
-            End If
+            NT.SalvaLog("Apro il programma", 1, NT.IdProgramma, Errore)
 
             FM = New FMain
             FM.Text = NT.TitoloProgramma
